@@ -56,9 +56,7 @@ Public Class Form1
         Board4_Matched.Text = ""
         Board5_Matched.Text = ""
         Board6_Matched.Text = ""
-        ' The Double 5.02 is turned into text with the current culture, so it shows as "5.02" or
-        ' "5,02" depending on the machine's settings.
-        FormRevBox.Text = 5.02
+        FormRevBox.Text = "5.02"
         Module1.Open_Rev_File()
         ' The title reads labelfilename only after Open_Rev_File and Get_Filename have run, so
         ' keep this order.
@@ -81,7 +79,7 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-    
+        FormRevBox.Text = "5.02"
     End Sub
 
     Private Sub TextBox12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Board1_Latest_Rev.TextChanged
