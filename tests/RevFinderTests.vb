@@ -35,19 +35,17 @@ Public Class RevFinderTests
     <Fact>
     Public Sub Open_ShowsBoardsLatestRevisionsAndMatches()
         Dim form As Form1 = Global.RevFinder.My.MyProject.Forms.Form1
-        Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         Try
-            Open(folder, "promod.rev", "CM Type,Pro Mod", "User Interface,6.3", "Timer,4.0", "Air Reg 1,3.3", "Air Reg 2,3.3", "Air Reg 3,3.3", "Clutch Reg,2.7", "Safety Box,1.4")
+            Open("promod.rev", "CM Type,Pro Mod", "User Interface,6.3", "Timer,4.0", "Air Reg 1,3.3", "Air Reg 2,3.3", "Air Reg 3,3.3", "Clutch Reg,2.7", "Safety Box,1.4")
             Assert.Equal(New String() {"User Interface|6.3|6.3|OK", "Timer|4.0|4.1|NO", "Air Reg 1|3.3|3.3|OK", "Air Reg 2|3.3|3.3|OK", "Air Reg 3|3.3|3.3|OK", "Clutch Reg|2.7|2.7|OK", "True|1.4|1.4|OK"}, Boards(form))
             Assert.Equal("Pro Mod", form.Device_type_text_box.Text)
             Assert.Equal("promod.rev", Global.RevFinder.Module1.labelfilename)
 
-            Open(folder, "street.rev", "CM Type,Street", "Timer,4.1", "Clutch Reg")
+            Open("street.rev", "CM Type,Street", "Timer,4.1", "Clutch Reg")
             Assert.Equal(New String() {"Timer|4.1|4.1|OK", "Clutch Reg||2.7|NO", "|||", "|||", "|||", "|||", "False|||"}, Boards(form))
             Assert.Equal("Street", form.Device_type_text_box.Text)
             Assert.Equal("street.rev", Global.RevFinder.Module1.labelfilename)
         Finally
-            Directory.Delete(folder, True)
             form.Dispose()
         End Try
     End Sub
@@ -59,18 +57,14 @@ Public Class RevFinderTests
     <Fact>
     Public Sub Open_UnknownBoardAndCancel()
         Dim form As Form1 = Global.RevFinder.My.MyProject.Forms.Form1
-        Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         Try
-            Open(folder, "nitrous.rev", "Nitrous Reg,1.0", "Safety Box,1.3")
+            Open("nitrous.rev", "Nitrous Reg,1.0", "Safety Box,1.3")
             Assert.Equal(New String() {"Nitrous Reg|1.0||NO", "|||", "|||", "|||", "|||", "|||", "True|1.3|1.4|NO"}, Boards(form))
 
-            Global.RevFinder.Module1.Read_Rev_File("")
-            Global.RevFinder.Module1.Get_Filename()
-            Global.RevFinder.Module1.COMPARE_REVS()
+            Read("")
             Assert.Equal(New String() {"|||", "|||", "|||", "|||", "|||", "|||", "False|||"}, Boards(form))
             Assert.Equal("", Global.RevFinder.Module1.labelfilename)
         Finally
-            Directory.Delete(folder, True)
             form.Dispose()
         End Try
     End Sub
@@ -117,10 +111,24 @@ Public Class RevFinderTests
         End Try
     End Sub
 
-    Private Sub Open(ByVal folder As String, ByVal name As String, ByVal ParamArray lines() As String)
-        Dim revision_file As String = Path.Combine(folder, name)
-        File.WriteAllLines(revision_file, lines)
-        Global.RevFinder.Module1.Read_Rev_File(revision_file)
+    ''' <summary>
+    ''' Writes a revision file of these lines and reads it.
+    ''' </summary>
+    Private Sub Open(ByVal name As String, ByVal ParamArray lines() As String)
+        Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Try
+            File.WriteAllLines(Path.Combine(folder, name), lines)
+            Read(Path.Combine(folder, name))
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Reads the revision file at path ("" for a cancelled Open) as Form1 does past the dialog.
+    ''' </summary>
+    Private Sub Read(ByVal path As String)
+        Global.RevFinder.Module1.Read_Rev_File(path)
         Global.RevFinder.Module1.Get_Filename()
         Global.RevFinder.Module1.COMPARE_REVS()
     End Sub
