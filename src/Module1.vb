@@ -47,11 +47,7 @@ Module Module1
     ''' </summary>
     Public Sub Open_Rev_File()
         Dim dialog As New System.Windows.Forms.OpenFileDialog
-        If dialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            Read_Rev_File(dialog.FileName)
-        Else
-            Read_Rev_File("")
-        End If
+        Read_Rev_File(If(dialog.ShowDialog() = System.Windows.Forms.DialogResult.OK, dialog.FileName, ""))
     End Sub
 
     ''' <summary>
@@ -68,15 +64,16 @@ Module Module1
         If path <> "" Then
             For Each line As String In System.IO.File.ReadAllLines(path)
                 Dim fields() As String = line.Split(New Char() {","c}, 2)
+                Dim name As String = fields(0).Trim()
                 Dim rev As String = If(fields.Length > 1, fields(1).Trim(), "")
-                Select Case fields(0).Trim()
+                Select Case name
                     Case "CM Type"
                         Form1.Device_type_text_box.Text = rev
                     Case "Safety Box"
                         Form1.SB_Board_Rev.Text = rev
                         Form1.SBCheckBox.Checked = True
                     Case Else
-                        names.Add(fields(0).Trim())
+                        names.Add(name)
                         revs.Add(rev)
                 End Select
             Next
