@@ -70,7 +70,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Board3_Label.Click
+    Private Sub Board3_Label_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Board3_Label.Click
 
     End Sub
 
@@ -82,23 +82,23 @@ Public Class Form1
         FormRevBox.Text = "5.02"
     End Sub
 
-    Private Sub TextBox12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Board1_Latest_Rev.TextChanged
+    Private Sub Board1_Latest_Rev_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Board1_Latest_Rev.TextChanged
 
     End Sub
 
-    Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Board1_Matched.Click
+    Private Sub Board1_Matched_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Board1_Matched.Click
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FormRevBox.TextChanged
+    Private Sub FormRevBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FormRevBox.TextChanged
 
     End Sub
 
-    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SB_Board_Label.Click
+    Private Sub SB_Board_Label_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SB_Board_Label.Click
 
     End Sub
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SB_Board_Rev.TextChanged
+    Private Sub SB_Board_Rev_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SB_Board_Rev.TextChanged
 
     End Sub
 
@@ -110,7 +110,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Label2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
+    Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
 
     End Sub
 
@@ -132,7 +132,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SBCheckBox.CheckedChanged
+    Private Sub SBCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SBCheckBox.CheckedChanged
 
     End Sub
 
